@@ -199,6 +199,8 @@ Public Class Translator
         ' example, "chash" becomes "thash" and then "tha(!)" in Brawish, and goes back to "chash"
         ' in Xezegonish. The match is on characters alone, so a "t" and an "h" typed as two
         ' separate keys are converted like the pair key.
+        ' With nothing typed there is nothing to convert, and the hint set above stays.
+        If trans = Nothing Then Exit Sub
         If chose = "Brawish" Then
             trans = Replace(trans, "ch", "th")
             lblShow.Text = trans

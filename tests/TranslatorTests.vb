@@ -70,6 +70,7 @@ Public Class TranslatorTests
     <Fact>
     Public Sub ChoosingAScriptSetsItsKeyImagesAndRewritesThePairs()
         Using form = Open(Xezegonish)
+            Assert.Equal("Translation will appear here.", form.lblShow.Text)
             Assert.NotNull(form.btnA.Image)
             Assert.NotNull(form.btnE2.Image)
             Assert.Null(form.btn1.Image)
