@@ -10,7 +10,7 @@ Public Class Translator
     ''' </summary>
     Dim trans As String
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Translator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.CenterToScreen()
 
         ' A Transparent control draws its parent's background. Moving these controls onto
@@ -27,7 +27,7 @@ Public Class Translator
         ToolTip1.SetToolTip(secret, "Oh?")
     End Sub
     'clear button
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BtnClear.Click
+    Private Sub BtnClear_Click(sender As Object, e As EventArgs) Handles BtnClear.Click
         ' The label gets a message rather than an empty string. The next key press overwrites it,
         ' because appending to Nothing yields the single new character.
         lblShow.Text = "Current Translation cleared!"
